@@ -17,8 +17,8 @@ Public Class Form1
             ' control.exe itself cannot be started.
             Shell("control.exe /name Microsoft.BitLockerDriveEncryption", AppWinStyle.NormalFocus)
         Catch ex As Exception
-            ' This text is repeated word for word in every tool handler. Changing the wording
-            ' means changing every copy.
+            ' This text is repeated word for word in every tool and link handler. Changing the
+            ' wording means changing every copy.
             MsgBox("Unable to find Program. Maybe your OS does not include it or the file is missing.", MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
@@ -395,31 +395,41 @@ Public Class Form1
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         Try
             ' If Shell cannot start the address, the Catch opens it with Process.Start, which
-            ' hands an http address to the registered browser. An exception from that second call
-            ' is not caught and leaves the handler.
+            ' hands an http address to the registered browser. If that fails too, the error box
+            ' says so.
             Shell("http://www.publisher.example/", AppWinStyle.MinimizedFocus)
         Catch ex As Exception
-            Process.Start("http://www.publisher.example/")
+            Try
+                Process.Start("http://www.publisher.example/")
+            Catch
+                MsgBox("Unable to find Program. Maybe your OS does not include it or the file is missing.", MsgBoxStyle.Critical, "Error")
+            End Try
         End Try
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
         Try
-            ' Same fallback as LinkLabel1. An exception from Process.Start in the Catch is not
-            ' handled here.
+            ' Same fallback as LinkLabel1.
             Shell("http://www.author.example/", AppWinStyle.MinimizedFocus)
         Catch ex As Exception
-            Process.Start("http://www.author.example/")
+            Try
+                Process.Start("http://www.author.example/")
+            Catch
+                MsgBox("Unable to find Program. Maybe your OS does not include it or the file is missing.", MsgBoxStyle.Critical, "Error")
+            End Try
         End Try
     End Sub
 
     Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
         Try
-            ' Same fallback as LinkLabel1. An exception from Process.Start in the Catch is not
-            ' handled here.
+            ' Same fallback as LinkLabel1.
             Shell("http://forum.publisher.example/windows-access-panel-feedback-suggestions.html", AppWinStyle.MinimizedFocus)
         Catch ex As Exception
-            Process.Start("http://forum.publisher.example/windows-access-panel-feedback-suggestions.html")
+            Try
+                Process.Start("http://forum.publisher.example/windows-access-panel-feedback-suggestions.html")
+            Catch
+                MsgBox("Unable to find Program. Maybe your OS does not include it or the file is missing.", MsgBoxStyle.Critical, "Error")
+            End Try
         End Try
     End Sub
 
@@ -469,11 +479,14 @@ Public Class Form1
 
     Private Sub LinkLabel5_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel5.LinkClicked
         Try
-            ' Same fallback as LinkLabel1. An exception from Process.Start in the Catch is not
-            ' handled here.
+            ' Same fallback as LinkLabel1.
             Shell("http://www.publisher.example/windows-access-panel-for-windows-7-vista", AppWinStyle.MinimizedFocus)
         Catch ex As Exception
-            Process.Start("http://www.publisher.example/windows-access-panel-for-windows-7-vista")
+            Try
+                Process.Start("http://www.publisher.example/windows-access-panel-for-windows-7-vista")
+            Catch
+                MsgBox("Unable to find Program. Maybe your OS does not include it or the file is missing.", MsgBoxStyle.Critical, "Error")
+            End Try
         End Try
     End Sub
 End Class

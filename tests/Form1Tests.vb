@@ -102,15 +102,17 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub AToolThatCannotStartEndsInTheErrorBox()
+    Public Sub AToolOrPageThatCannotStartEndsInTheErrorBox()
         Dim emptyRoot As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
         Dim record As String = IO.Path.Combine(emptyRoot, "record")
         Dim boxes = RunOnWindows(emptyRoot, record,
             Sub(form)
                 form.CheckDisk.PerformClick()
                 form.DiskCleanup.PerformClick()
+                ' Mono here cannot hand an http address to a browser, so the HOMEPAGE link can't open.
+                GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.LinkLabel5, {New LinkLabelLinkClickedEventArgs(form.LinkLabel5.Links(0))})
             End Sub)
-        Assert.Equal({"Error", "Error"}, boxes)
+        Assert.Equal({"Error", "Error", "Error"}, boxes)
         Assert.False(IO.File.Exists(record))
     End Sub
 End Class
