@@ -441,11 +441,7 @@ Public Class Form1
         End Try
     End Sub
 
-    ''' <summary>
-    ''' The _1 suffix is only part of the method name. The Handles clause alone decides which
-    ''' control's click runs it.
-    ''' </summary>
-    Private Sub SystemConfiguration_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SystemConfiguration.Click
+    Private Sub SystemConfiguration_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SystemConfiguration.Click
         Try
             Process.Start(Environ("SystemRoot") & "\system32\msconfig.exe")
         Catch ex As Exception
@@ -453,7 +449,7 @@ Public Class Form1
         End Try
     End Sub
 
-    Private Sub SystemInformation_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SystemInformation.Click
+    Private Sub SystemInformation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SystemInformation.Click
         Try
             Process.Start(Environ("SystemRoot") & "\system32\msinfo32.exe")
         Catch ex As Exception
@@ -461,7 +457,7 @@ Public Class Form1
         End Try
     End Sub
 
-    Private Sub PerformanceMonitor_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PerformanceMonitor.Click
+    Private Sub PerformanceMonitor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PerformanceMonitor.Click
         Try
             Process.Start(Environ("SystemRoot") & "\system32\perfmon.exe")
         Catch ex As Exception
@@ -469,7 +465,7 @@ Public Class Form1
         End Try
     End Sub
 
-    Private Sub ResourceMonitor_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResourceMonitor.Click
+    Private Sub ResourceMonitor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResourceMonitor.Click
         Try
             Process.Start(Environ("SystemRoot") & "\system32\resmon.exe")
         Catch ex As Exception
