@@ -55,11 +55,11 @@ Partial Class Form1
         Me.RemoteAssistance = New CommandLink.CommandLink
         Me.NetworkSharedFolderWizard = New CommandLink.CommandLink
         Me.MobilityCenter = New CommandLink.CommandLink
-        Me.MemoryDignostic = New CommandLink.CommandLink
+        Me.MemoryDiagnostic = New CommandLink.CommandLink
         Me.IExpressWizard = New CommandLink.CommandLink
         Me.FileEncryptionWizard = New CommandLink.CommandLink
         Me.DriverVerifierManager = New CommandLink.CommandLink
-        Me.DirectXDignostics = New CommandLink.CommandLink
+        Me.DirectXDiagnostics = New CommandLink.CommandLink
         Me.CharacterMap = New CommandLink.CommandLink
         Me.CharacterEditor = New CommandLink.CommandLink
         Me.ChangeMonitorDPI = New CommandLink.CommandLink
@@ -393,11 +393,11 @@ Partial Class Form1
         Me.TabPage2.Controls.Add(Me.RemoteAssistance)
         Me.TabPage2.Controls.Add(Me.NetworkSharedFolderWizard)
         Me.TabPage2.Controls.Add(Me.MobilityCenter)
-        Me.TabPage2.Controls.Add(Me.MemoryDignostic)
+        Me.TabPage2.Controls.Add(Me.MemoryDiagnostic)
         Me.TabPage2.Controls.Add(Me.IExpressWizard)
         Me.TabPage2.Controls.Add(Me.FileEncryptionWizard)
         Me.TabPage2.Controls.Add(Me.DriverVerifierManager)
-        Me.TabPage2.Controls.Add(Me.DirectXDignostics)
+        Me.TabPage2.Controls.Add(Me.DirectXDiagnostics)
         Me.TabPage2.Controls.Add(Me.CharacterMap)
         Me.TabPage2.Controls.Add(Me.CharacterEditor)
         Me.TabPage2.Controls.Add(Me.ChangeMonitorDPI)
@@ -543,20 +543,20 @@ Partial Class Form1
         Me.MobilityCenter.Text = "Mobility Center: "
         Me.MobilityCenter.UseVisualStyleBackColor = True
         '
-        'MemoryDignostic
+        'MemoryDiagnostic
         '
-        Me.MemoryDignostic.DescriptionText = ""
-        Me.MemoryDignostic.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MemoryDignostic.HeaderText = "Memory Diagnostics"
-        Me.MemoryDignostic.Image = CType(resources.GetObject("MemoryDignostic.Image"), System.Drawing.Bitmap)
-        Me.MemoryDignostic.ImageScalingSize = New System.Drawing.Size(32, 32)
-        Me.MemoryDignostic.ImageVerticalAlign = CommandLink.CommandLink.VerticalAlign.Center
-        Me.MemoryDignostic.Location = New System.Drawing.Point(255, 174)
-        Me.MemoryDignostic.Name = "MemoryDignostic"
-        Me.MemoryDignostic.Size = New System.Drawing.Size(213, 50)
-        Me.MemoryDignostic.TabIndex = 10
-        Me.MemoryDignostic.Text = "Memory Diagnostics: "
-        Me.MemoryDignostic.UseVisualStyleBackColor = True
+        Me.MemoryDiagnostic.DescriptionText = ""
+        Me.MemoryDiagnostic.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MemoryDiagnostic.HeaderText = "Memory Diagnostics"
+        Me.MemoryDiagnostic.Image = CType(resources.GetObject("MemoryDiagnostic.Image"), System.Drawing.Bitmap)
+        Me.MemoryDiagnostic.ImageScalingSize = New System.Drawing.Size(32, 32)
+        Me.MemoryDiagnostic.ImageVerticalAlign = CommandLink.CommandLink.VerticalAlign.Center
+        Me.MemoryDiagnostic.Location = New System.Drawing.Point(255, 174)
+        Me.MemoryDiagnostic.Name = "MemoryDiagnostic"
+        Me.MemoryDiagnostic.Size = New System.Drawing.Size(213, 50)
+        Me.MemoryDiagnostic.TabIndex = 10
+        Me.MemoryDiagnostic.Text = "Memory Diagnostics: "
+        Me.MemoryDiagnostic.UseVisualStyleBackColor = True
         '
         'IExpressWizard
         '
@@ -603,20 +603,20 @@ Partial Class Form1
         Me.DriverVerifierManager.Text = "Driver Verifier Manager: "
         Me.DriverVerifierManager.UseVisualStyleBackColor = True
         '
-        'DirectXDignostics
+        'DirectXDiagnostics
         '
-        Me.DirectXDignostics.DescriptionText = ""
-        Me.DirectXDignostics.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DirectXDignostics.HeaderText = "DirectX Diagnostics"
-        Me.DirectXDignostics.Image = CType(resources.GetObject("DirectXDignostics.Image"), System.Drawing.Bitmap)
-        Me.DirectXDignostics.ImageScalingSize = New System.Drawing.Size(32, 32)
-        Me.DirectXDignostics.ImageVerticalAlign = CommandLink.CommandLink.VerticalAlign.Center
-        Me.DirectXDignostics.Location = New System.Drawing.Point(255, 95)
-        Me.DirectXDignostics.Name = "DirectXDignostics"
-        Me.DirectXDignostics.Size = New System.Drawing.Size(213, 50)
-        Me.DirectXDignostics.TabIndex = 6
-        Me.DirectXDignostics.Text = "DirectX Diagnostics: "
-        Me.DirectXDignostics.UseVisualStyleBackColor = True
+        Me.DirectXDiagnostics.DescriptionText = ""
+        Me.DirectXDiagnostics.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DirectXDiagnostics.HeaderText = "DirectX Diagnostics"
+        Me.DirectXDiagnostics.Image = CType(resources.GetObject("DirectXDiagnostics.Image"), System.Drawing.Bitmap)
+        Me.DirectXDiagnostics.ImageScalingSize = New System.Drawing.Size(32, 32)
+        Me.DirectXDiagnostics.ImageVerticalAlign = CommandLink.CommandLink.VerticalAlign.Center
+        Me.DirectXDiagnostics.Location = New System.Drawing.Point(255, 95)
+        Me.DirectXDiagnostics.Name = "DirectXDiagnostics"
+        Me.DirectXDiagnostics.Size = New System.Drawing.Size(213, 50)
+        Me.DirectXDiagnostics.TabIndex = 6
+        Me.DirectXDiagnostics.Text = "DirectX Diagnostics: "
+        Me.DirectXDiagnostics.UseVisualStyleBackColor = True
         '
         'CharacterMap
         '
@@ -1121,11 +1121,11 @@ Partial Class Form1
     Friend WithEvents RemoteAssistance As CommandLink.CommandLink
     Friend WithEvents NetworkSharedFolderWizard As CommandLink.CommandLink
     Friend WithEvents MobilityCenter As CommandLink.CommandLink
-    Friend WithEvents MemoryDignostic As CommandLink.CommandLink
+    Friend WithEvents MemoryDiagnostic As CommandLink.CommandLink
     Friend WithEvents IExpressWizard As CommandLink.CommandLink
     Friend WithEvents FileEncryptionWizard As CommandLink.CommandLink
     Friend WithEvents DriverVerifierManager As CommandLink.CommandLink
-    Friend WithEvents DirectXDignostics As CommandLink.CommandLink
+    Friend WithEvents DirectXDiagnostics As CommandLink.CommandLink
     Friend WithEvents CharacterMap As CommandLink.CommandLink
     Friend WithEvents CharacterEditor As CommandLink.CommandLink
     Friend WithEvents ChangeMonitorDPI As CommandLink.CommandLink

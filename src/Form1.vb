@@ -254,7 +254,7 @@ Public Class Form1
         End Try
     End Sub
 
-    Private Sub DirectXDignostics_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DirectXDignostics.Click
+    Private Sub DirectXDiagnostics_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DirectXDiagnostics.Click
         Try
             Process.Start(Environ("SystemRoot") & "\system32\dxdiag.exe")
         Catch ex As Exception
@@ -286,7 +286,7 @@ Public Class Form1
         End Try
     End Sub
 
-    Private Sub MemoryDignostic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MemoryDignostic.Click
+    Private Sub MemoryDiagnostic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MemoryDiagnostic.Click
         Try
             Process.Start(Environ("SystemRoot") & "\system32\MdSched.exe")
         Catch ex As Exception
